@@ -1,0 +1,13 @@
+Module Wait_Function
+    Sub Delay(ByVal dblSecs As Double)
+        Dim Init As Date = Now.AddSeconds(1.1574074074074073E-05)
+        Dim Finish As Date = Init.AddSeconds _
+        (dblSecs)
+        'Loop until the Wait time is reached
+        Do While (DateTime.Compare(Now, Finish) <= 0)
+            ' Processes window messages so the form keeps responding during the wait.
+            Application.DoEvents()
+        Loop
+    End Sub
+
+End Module
