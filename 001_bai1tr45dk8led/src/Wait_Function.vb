@@ -1,4 +1,4 @@
-Module Wait_Function
+Public Module Wait_Function
     Sub Delay(ByVal dblSecs As Double)
         Dim Init As Date = Now.AddSeconds(1.1574074074074073E-05)
         Dim Finish As Date = Init.AddSeconds _
