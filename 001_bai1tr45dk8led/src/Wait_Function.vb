@@ -1,10 +1,10 @@
 Public Module Wait_Function
     Sub Delay(ByVal dblSecs As Double)
-        Dim Init As Date = Now.AddSeconds(1.1574074074074073E-05)
+        Dim Init As Date = Now.AddSeconds(1 / 86400)
         Dim Finish As Date = Init.AddSeconds _
         (dblSecs)
         'Loop until the Wait time is reached
-        Do While (DateTime.Compare(Now, Finish) <= 0)
+        Do While Now <= Finish
             ' Processes window messages so the form keeps responding during the wait.
             Application.DoEvents()
         Loop
