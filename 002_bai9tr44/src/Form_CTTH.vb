@@ -14,7 +14,7 @@ Public Class Form_CTTH
             r = TextBox_nhapr6.Text
             pi = 3.141592654
             ' For r = 2 the area is about 12.566, the same as the circumference.
-            dientich = (pi) * r ^ 2
+            dientich = pi * r ^ 2
             TextBox_dientich.Text = dientich
         Catch
             MessageBox.Show("Nhập bán kính R rồi thực hiện phép toán.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -202,7 +202,7 @@ Public Class Form_CTTH
         r = TextBox_nhapr6.Text
         pi = 3.141592654
         chuvi = (2 * pi) * r
-        dientich = (pi) * r ^ 2
+        dientich = pi * r ^ 2
         TextBox_chuvi.Text = chuvi
         TextBox_dientich.Text = dientich
     End Sub
